@@ -123,7 +123,7 @@ Public Class MainFormTests
     <Fact>
     Public Sub WithoutTheGameFolderTextboxesStayBlankAndButtonsSayNotFound()
         Start(withFile:=False)
-        Assert.Equal(New String(" "c, 20), Values())
+        Assert.True(Keys.All(Function(k) Box(k).Text = ""))
         Assert.Equal("user.settings not found.", Click("btnOutput"))
         Assert.Equal("user.settings not found.", Click("btnSave"))
     End Sub
