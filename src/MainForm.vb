@@ -7,7 +7,7 @@ Public Class MainForm
     Dim setFileDataNew As String = ""
     ''' <summary>
     ''' Values end at this CRLF pair, so the settings file must use CRLF line endings for
-    ''' ReturnScope and SaveScope to find a value's end.
+    ''' ReturnScope and SaveScope to find a key's line and a value's end.
     ''' </summary>
     Dim newLine As String = vbNewLine
     Public Class WSetting
@@ -101,11 +101,16 @@ Public Class MainForm
 
     Public Function ReturnScope(ByVal filedata As String, ByVal findstring1 As String, ByVal findstring2 As String)
         Dim savedata As String = ""
-        ' Returns the text between the first occurrence of findstring1 and the next findstring2
+        ' Returns the text between findstring1 at the start of a line and the next findstring2
         ' after it. For example, if "DecalsHideDistance=" (19 characters) starts at index 100 and
         ' the next line break is at 121, the result is the 2 characters from 119, such as "15". It
-        ' throws if the key is absent, or if no line break follows it.
-        savedata = filedata.Substring(filedata.IndexOf(findstring1) + findstring1.Length, filedata.IndexOf(findstring2, filedata.IndexOf(findstring1)) - (filedata.IndexOf(findstring1) + findstring1.Length))
+        ' is empty if the key is absent, and throws if no line break follows it.
+        ' A line break is put before the text and the key, so a key is found only where a line
+        ' starts ("DecalsHideDistance=" not inside "DynamicDecalsHideDistance="); the index is the
+        ' key's own in filedata.
+        Dim keyIndex As Integer = (findstring2 + filedata).IndexOf(findstring2 + findstring1)
+        If keyIndex = -1 Then Return savedata
+        savedata = filedata.Substring(keyIndex + findstring1.Length, filedata.IndexOf(findstring2, keyIndex) - (keyIndex + findstring1.Length))
         Return savedata
     End Function
     Public Function removereadonly(ByVal FilePath As String)
@@ -144,13 +149,14 @@ Public Class MainForm
         Return CheckExist
     End Function
     ''' <summary>
-    ''' Searches all subfolders. Matches are appended without a separator, so the result is a single
-    ''' path only when exactly one file matches. It is empty when none do.
+    ''' Searches all subfolders and returns the first match, such as the file itself before a
+    ''' backup copy in a subfolder. It is empty when none match.
     ''' </summary>
     Public Function DirSearchFile(ByVal sDir As String, FileName As String)
         Dim retval As String = ""
         For Each f As String In My.Computer.FileSystem.GetFiles(sDir, FileIO.SearchOption.SearchAllSubDirectories, FileName)
-            retval += f
+            retval = f
+            Exit For
         Next
         Return retval
     End Function
@@ -182,10 +188,12 @@ Public Class MainForm
     ''' before.
     ''' </summary>
     Public Function SaveScope(ByRef filedata As String, ws As WSetting, wstb As TextBox, ByVal findstring1 As String, ByVal findstring2 As String)
-        ' The first IndexOf of findstring1 decides which line is replaced, here as in ReturnScope,
-        ' so reading and writing always hit the same line.
-        Dim setData0 As String = filedata.Substring(0, filedata.IndexOf(findstring1))
-        Dim setData2 As String = filedata.Substring(filedata.IndexOf(findstring2, filedata.IndexOf(findstring1)))
+        ' The key is found at the start of a line, here as in ReturnScope, so reading and writing
+        ' always hit the same line. A key that the text lacks leaves the text as it is.
+        Dim keyIndex As Integer = (findstring2 + filedata).IndexOf(findstring2 + findstring1)
+        If keyIndex = -1 Then Exit Function
+        Dim setData0 As String = filedata.Substring(0, keyIndex)
+        Dim setData2 As String = filedata.Substring(filedata.IndexOf(findstring2, keyIndex))
         Dim newData As String = ws.FindString + wstb.Text
         setFileDataNew = setData0 + newData + setData2
         setFileData = setFileDataNew

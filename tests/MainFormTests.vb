@@ -9,9 +9,10 @@ Public Class MainFormTests
     Shared ReadOnly GameDir As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "The Witcher 3")
     Dim form As Witcher3Tweaks.MainForm
 
-    ' Lays out "The Witcher 3" (holding a copy of the sample in subFolder, or nothing) and opens
-    ' the form, which runs MainForm_Load.
-    Function Start(Optional withFile As Boolean = True, Optional subFolder As String = "") As String
+    ' Lays out "The Witcher 3" (holding text, by default the sample's, in subFolder, or nothing;
+    ' and a backup copy in "backup" if given) and opens the form, which runs MainForm_Load.
+    Function Start(Optional withFile As Boolean = True, Optional subFolder As String = "", Optional text As String = Nothing, Optional backup As String = Nothing) As String
+        form?.Close()
         If Directory.Exists(GameDir) Then
             For Each f In Directory.GetFiles(GameDir, "*", SearchOption.AllDirectories)
                 File.SetAttributes(f, FileAttributes.Normal)
@@ -21,10 +22,14 @@ Public Class MainFormTests
         Dim target = Path.Combine(GameDir, subFolder, "user.settings")
         If withFile Then
             Directory.CreateDirectory(Path.GetDirectoryName(target))
-            File.Copy(Sample, target)
+            File.WriteAllText(target, If(text, File.ReadAllText(Sample)))
+        End If
+        If backup IsNot Nothing Then
+            Directory.CreateDirectory(Path.Combine(GameDir, "backup"))
+            File.WriteAllText(Path.Combine(GameDir, "backup", "user.settings"), backup)
         End If
         form = New Witcher3Tweaks.MainForm()
-        form.Show()
+        Answer(AddressOf form.Show)
         Return target
     End Function
 
@@ -36,9 +41,9 @@ Public Class MainFormTests
         Return String.Join(" ", Keys.Select(Function(k) Box(k).Text))
     End Function
 
-    ' Clicks a button or menu item and returns the text of the message box it shows, closing it,
-    ' or Nothing when none comes up. The timer ticks inside the message box's modal loop.
-    Function Click(name As String) As String
+    ' Runs action and returns the text of the message box it shows, closing it, or Nothing when
+    ' none comes up. The timer ticks inside the message box's modal loop.
+    Function Answer(action As Action) As String
         Dim message As String = Nothing
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick,
@@ -53,13 +58,24 @@ Public Class MainFormTests
                 Next
             End Sub
         timer.Start()
-        If name.EndsWith("ToolStripMenuItem") Then
-            CType(form.MainMenuStrip.Items(0), ToolStripMenuItem).DropDownItems(name).PerformClick()
-        Else
-            CType(form.Controls.Find(name, True)(0), Button).PerformClick()
-        End If
-        timer.Dispose()
+        Try
+            action()
+        Finally
+            timer.Dispose()
+        End Try
         Return message
+    End Function
+
+    ' Clicks a button or menu item; returns what Answer does.
+    Function Click(name As String) As String
+        Return Answer(
+            Sub()
+                If name.EndsWith("ToolStripMenuItem") Then
+                    CType(form.MainMenuStrip.Items(0), ToolStripMenuItem).DropDownItems(name).PerformClick()
+                Else
+                    CType(form.Controls.Find(name, True)(0), Button).PerformClick()
+                End If
+            End Sub)
     End Function
 
     Function Output() As String
@@ -74,7 +90,11 @@ Public Class MainFormTests
     Public Sub LoadShowsTheValuesOfAFileInASubfolder()
         Start(subFolder:="profile")
         Dim lines = File.ReadAllLines(Sample)
-        Assert.Equal(String.Join(" ", Keys.Select(Function(k) lines.First(Function(l) l.StartsWith(k & "=")).Substring(k.Length + 1))), Values())
+        Dim sampleValues = String.Join(" ", Keys.Select(Function(k) lines.First(Function(l) l.StartsWith(k & "=")).Substring(k.Length + 1)))
+        Assert.Equal(sampleValues, Values())
+        ' A backup copy in a subfolder: the file in the game folder itself is read.
+        Start(backup:=File.ReadAllText(Sample).Replace("DecalsHideDistance=40", "DecalsHideDistance=41"))
+        Assert.Equal(sampleValues, Values())
     End Sub
 
     <Fact>
@@ -105,6 +125,14 @@ Public Class MainFormTests
         Click("btnOutput")
         Assert.Contains(vbCrLf & "CascadeShadowDistanceScale1=3" & vbCrLf, Output())
         Assert.Contains(vbCrLf & "DecalsHideDistance=99" & vbCrLf, Output())
+        ' DynamicDecalsHideDistance, whose name holds DecalsHideDistance's, comes first, and
+        ' GrassDistanceScale is missing: its textbox stays blank and the text keeps no such line.
+        Dim text = File.ReadAllText(Sample).Replace("DecalsHideDistance=40" & vbCrLf & "DynamicDecalsHideDistance=30", "DynamicDecalsHideDistance=30" & vbCrLf & "DecalsHideDistance=40").Replace("GrassDistanceScale=0.7" & vbCrLf, "")
+        Start(text:=text)
+        Assert.Equal("40 30 ", Box("DecalsHideDistance").Text & " " & Box("DynamicDecalsHideDistance").Text & " " & Box("GrassDistanceScale").Text)
+        Box("DecalsHideDistance").Text = "99"
+        Click("btnOutput")
+        Assert.Equal(text.Replace("DecalsHideDistance=40", "DecalsHideDistance=99"), Output())
     End Sub
 
     <Fact>
