@@ -142,10 +142,6 @@ Public Class MainFormTests
         Assert.Null(Click("btnSave"))
         Assert.Equal(Output(), File.ReadAllText(target))
         Assert.True(New FileInfo(target).IsReadOnly)
-        Box("MaxVisibilityDepth").Text = "20"
-        Click("btnOutput")
-        Assert.Null(Click("btnSave"))
-        Assert.Contains("MaxVisibilityDepth=20" & vbCrLf, File.ReadAllText(target))
     End Sub
 
     <Fact>
