@@ -27,7 +27,7 @@ Partial Class MainForm
         Me.TextBox1 = New System.Windows.Forms.TextBox()
         Me.gbDetailLevel = New System.Windows.Forms.GroupBox()
         Me.tbDecalsChance = New System.Windows.Forms.TextBox()
-        Me.lbl = New System.Windows.Forms.Label()
+        Me.lblDecalsChance = New System.Windows.Forms.Label()
         Me.tbDecalsSpawnDistanceCutoff = New System.Windows.Forms.TextBox()
         Me.lblDecalsSpawnDistanceCutoff = New System.Windows.Forms.Label()
         Me.tbSwarmHideDistance = New System.Windows.Forms.TextBox()
@@ -103,7 +103,7 @@ Partial Class MainForm
         'gbDetailLevel
         '
         Me.gbDetailLevel.Controls.Add(Me.tbDecalsChance)
-        Me.gbDetailLevel.Controls.Add(Me.lbl)
+        Me.gbDetailLevel.Controls.Add(Me.lblDecalsChance)
         Me.gbDetailLevel.Controls.Add(Me.tbDecalsSpawnDistanceCutoff)
         Me.gbDetailLevel.Controls.Add(Me.lblDecalsSpawnDistanceCutoff)
         Me.gbDetailLevel.Controls.Add(Me.tbSwarmHideDistance)
@@ -132,15 +132,15 @@ Partial Class MainForm
         Me.tbDecalsChance.Size = New System.Drawing.Size(36, 20)
         Me.tbDecalsChance.TabIndex = 13
         '
-        'lbl
+        'lblDecalsChance
         '
-        Me.lbl.AutoSize = True
-        Me.lbl.Location = New System.Drawing.Point(17, 152)
-        Me.lbl.Name = "lbl"
-        Me.lbl.Size = New System.Drawing.Size(77, 13)
-        Me.lbl.TabIndex = 12
-        Me.lbl.Text = "DecalsChance"
-        Me.ToolTip1.SetToolTip(Me.lbl, "Chance that certain attacks will create spawned decals, such as blood puddles. Th" &
+        Me.lblDecalsChance.AutoSize = True
+        Me.lblDecalsChance.Location = New System.Drawing.Point(17, 152)
+        Me.lblDecalsChance.Name = "lblDecalsChance"
+        Me.lblDecalsChance.Size = New System.Drawing.Size(77, 13)
+        Me.lblDecalsChance.TabIndex = 12
+        Me.lblDecalsChance.Text = "DecalsChance"
+        Me.ToolTip1.SetToolTip(Me.lblDecalsChance, "Chance that certain attacks will create spawned decals, such as blood puddles. Th" &
         "e higher the more blood spillage.")
         '
         'tbDecalsSpawnDistanceCutoff
@@ -687,7 +687,7 @@ Partial Class MainForm
     Friend WithEvents tbStripeHideDistance As TextBox
     Friend WithEvents lblStripeHideDistance As Label
     Friend WithEvents tbDecalsChance As TextBox
-    Friend WithEvents lbl As Label
+    Friend WithEvents lblDecalsChance As Label
     Friend WithEvents tbDecalsSpawnDistanceCutoff As TextBox
     Friend WithEvents lblDecalsSpawnDistanceCutoff As Label
     Friend WithEvents gbFoliageQuality As GroupBox
