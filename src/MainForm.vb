@@ -204,8 +204,6 @@ Public Class MainForm
             ' index.
             Dim tbList = New List(Of TextBox)(New TextBox() {tbDecalsHideDistance, tbDynamicDecalsHideDistance, tbDimmerHideDistance, tbStripeHideDistance, tbSwarmHideDistance, tbDecalsSpawnDistanceCutoff, tbDecalsChance, tbMaxVisibilityDepth, tbFoliageDistanceScale, tbGrassDistanceScale, tbGrassGenerationEfficiency, tbCascadeShadowFadeTreshold, tbCascadeShadowDistanceScale0, tbCascadeShadowDistanceScale1, tbCascadeShadowDistanceScale2, tbMaxTerrainShadowAtlasCount, tbFoliageShadowDistanceScale, tbTextureMemoryBudget, tbTextureStreamingCharacterDistanceLimitSq, tbTextureStreamingHeadsDistanceLimitSq, tbTextureStreamingDistanceLimitSq})
             For n = 0 To tbList.Count - 1
-                Dim name = WSList(n)
-                Dim tb = tbList(n)
                 ' Calls run in list order on the changing text. Each key is searched for again
                 ' after the earlier replacements.
                 SaveScope(setFileData, WSList(n), tbList(n), WSList(n).FindString, newLine)
