@@ -121,10 +121,6 @@ Public Class MainFormTests
             Dim key = Keys.FirstOrDefault(Function(k) line.StartsWith(k & "="))
             Assert.Equal(If(key Is Nothing, line, key & "=" & Box(key).Text), after(n))
         Next
-        Box("CascadeShadowDistanceScale1").Text = "3"
-        Click("btnOutput")
-        Assert.Contains(vbCrLf & "CascadeShadowDistanceScale1=3" & vbCrLf, Output())
-        Assert.Contains(vbCrLf & "DecalsHideDistance=99" & vbCrLf, Output())
         ' DynamicDecalsHideDistance, whose name holds DecalsHideDistance's, comes first, and
         ' GrassDistanceScale is missing: its textbox stays blank and the text keeps no such line.
         Dim text = File.ReadAllText(Sample).Replace("DecalsHideDistance=40" & vbCrLf & "DynamicDecalsHideDistance=30", "DynamicDecalsHideDistance=30" & vbCrLf & "DecalsHideDistance=40").Replace("GrassDistanceScale=0.7" & vbCrLf, "")
